@@ -144,7 +144,7 @@ Partial Public Class MainForm
         SavedIndex = 0
 
 
-        Timer1.Interval = 10
+        Timer1.Interval = 500
         Timer1.Enabled = True
 
         Timer2.Interval = 500

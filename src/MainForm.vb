@@ -220,6 +220,7 @@ Partial Public Class MainForm
         '
         'PalletePicture
         '
+        Me.PalletePicture.BackColor = System.Drawing.Color.White
         Me.PalletePicture.Location = New System.Drawing.Point(22, 12)
         Me.PalletePicture.Name = "PalletePicture"
         Me.PalletePicture.Size = New System.Drawing.Size(475, 411)
