@@ -409,6 +409,18 @@ Partial Public Class MainForm
         PickedColor.BackColor = ColorTranslator.FromOle(RGB(Picked.R, Picked.G, Picked.B))
     End Sub
 
+    Private Sub To_Clicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click, PictureBox2.Click, PictureBox3.Click, PictureBox4.Click, PictureBox5.Click, PictureBox6.Click, PictureBox7.Click, PictureBox8.Click, PictureBox9.Click, PictureBox10.Click, PictureBox11.Click, PictureBox12.Click
+        ' Slot N (PictureBoxN) keeps the picked colour in Saved(N - 1) and shows it in TextBoxN and
+        ' in the TextBoxNR, TextBoxNG and TextBoxNB row under it.
+        Dim N As Integer = CInt(Mid(sender.Name, Len("PictureBox") + 1))
+        Saved(N - 1) = Picked
+        sender.BackColor = ColorTranslator.FromOle(RGB(Picked.R, Picked.G, Picked.B))
+        Controls.Find("TextBox" & N, True)(0).Text = Picked.R.ToString("X2") & Picked.G.ToString("X2") & Picked.B.ToString("X2")
+        Controls.Find("TextBox" & N & "R", True)(0).Text = Format(Picked.R, "")
+        Controls.Find("TextBox" & N & "G", True)(0).Text = Format(Picked.G, "")
+        Controls.Find("TextBox" & N & "B", True)(0).Text = Format(Picked.B, "")
+    End Sub
+
     Private Sub PalletePicture_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PalletePicture.MouseClick
         Dim PanelGraphics As Graphics
         Dim LLine, RLine As Integer

@@ -1,5 +1,8 @@
+Imports System.Reflection
+
 ''' <summary>
-''' Shows MainForm as the program does, and pumps messages until Timer1's first Tick has run.
+''' Shows MainForm as the program does, and raises a control's or timer's event through its own
+''' protected On... method, as Windows Forms does when the user acts.
 ''' </summary>
 Module Helpers
 
@@ -12,5 +15,18 @@ Module Helpers
         Loop
         Return form
     End Function
+
+    Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal args As EventArgs)
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, New Object() {args})
+    End Sub
+
+    Public Sub ClickPalette(ByVal form As MainForm, ByVal p As Point)
+        Raise(form.PalletePicture, "OnMouseClick", New MouseEventArgs(MouseButtons.Left, 1, p.X, p.Y, 0))
+    End Sub
+
+    Public Sub Scroll(ByVal bar As TrackBar, ByVal value As Integer)
+        bar.Value = value
+        Raise(bar, "OnScroll", EventArgs.Empty)
+    End Sub
 
 End Module
