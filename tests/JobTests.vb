@@ -3,6 +3,7 @@
 Public Class JobTests
 
     Private Const WhiteBoxes As String = "255 255 255 FF FF FF 0 0 0 0 0 0 100 255 128 128"
+    Private Const RedBoxes As String = "255 0 0 FF 00 00 0 100 100 0 0 100 100 92 255 85"
 
     <Fact>
     Public Sub StartShowsTitleAndWhite()
@@ -19,7 +20,7 @@ Public Class JobTests
     Public Sub PickTakesColourInsideTriangleOnly()
         Using form As MainForm = ShowForm()
             Mouse(form, "OnMouseClick", MouseButtons.Left, PointR)
-            Assert.Equal("255 0 0 FF 00 00 0 100 100 0 0 100 100 92 255 85", Boxes(form))
+            Assert.Equal(RedBoxes, Boxes(form))
             Assert.Equal(New Integer() {255, 0, 0}, Bars(form))
             Assert.Equal(Color.Red.ToArgb, form.PickedColor.BackColor.ToArgb)
             Assert.Equal(100, Picked.M)
@@ -28,7 +29,7 @@ Public Class JobTests
             Mouse(form, "OnMouseClick", MouseButtons.Left, New Point(PointG.X - 1, PointG.Y))
             Mouse(form, "OnMouseClick", MouseButtons.Left, New Point(PointR.X, PointG.Y + 1))
             Mouse(form, "OnMouseClick", MouseButtons.Right, PointG)
-            Assert.Equal("255 0 0 FF 00 00 0 100 100 0 0 100 100 92 255 85", Boxes(form))
+            Assert.Equal(RedBoxes, Boxes(form))
             Assert.Equal(New Integer() {255, 0, 0}, Bars(form))
         End Using
     End Sub
