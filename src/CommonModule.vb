@@ -241,7 +241,7 @@ Module CommonModule
 
             Case 1
                 'Rec.601(LinearRGB)
-                ColorVal.Yc = CInt(0.298912 * ColorVal.R + 0.586611 * ColorVal.G + 0.114477 * ColorVal.B + 16)
+                ColorVal.Yc = CInt(0.298912 * ColorVal.R + 0.586611 * ColorVal.G + 0.114477 * ColorVal.B)
                 ColorVal.Cr = CInt(0.5 * ColorVal.R - 0.418358 * ColorVal.G - 0.081642 * ColorVal.B + 128)
                 ColorVal.Cb = CInt(-0.168777 * ColorVal.R - 0.331223 * ColorVal.G + 0.5 * ColorVal.B + 128)
 
@@ -267,7 +267,7 @@ Module CommonModule
 
         '丸め込み
         If ColorVal.Yc < 0 Then ColorVal.Yc = 0
-        ' Case 1 adds 16 to Yc, so white gives about 255 + 16 = 271, which is clamped here to 255.
+        ' Rounding can take a value just past 0..255 (pure blue gives Cb 256), so it is clamped here.
         If ColorVal.Yc > 255 Then ColorVal.Yc = 255
 
         If ColorVal.Cr < 0 Then ColorVal.Cr = 0

@@ -3,7 +3,7 @@
 Public Class JobTests
 
     Private Const WhiteBoxes As String = "255 255 255 FF FF FF 0 0 0 0 0 0 100 255 128 128"
-    Private Const RedBoxes As String = "255 0 0 FF 00 00 0 100 100 0 0 100 100 92 255 85"
+    Private Const RedBoxes As String = "255 0 0 FF 00 00 0 100 100 0 0 100 100 76 255 85"
 
     <Fact>
     Public Sub StartShowsTitleAndWhite()
@@ -72,7 +72,7 @@ Public Class JobTests
     Public Sub AdjustChangesOneChannel()
         Using form As MainForm = ShowForm()
             Scroll(form.RedAdjBar, 0)
-            Assert.Equal("0 255 255 00 FF FF 100 0 0 0 180 100 100 195 0 171", Boxes(form))
+            Assert.Equal("0 255 255 00 FF FF 100 0 0 0 180 100 100 179 0 171", Boxes(form))
             Assert.Equal(0, Picked.R)
             Assert.Equal(Color.Cyan.ToArgb, form.PickedColor.BackColor.ToArgb)
         End Using

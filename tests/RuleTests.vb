@@ -41,7 +41,8 @@ Public Class RuleTests
     <Fact>
     Public Sub YCrCbClampsToByte()
         Assert.Equal(New Integer() {255, 128, 128}, YCrCb(Rgb(255, 255, 255)))
-        Assert.Equal(New Integer() {45, 107, 255}, YCrCb(Rgb(0, 0, 255)))
+        Assert.Equal(New Integer() {29, 107, 255}, YCrCb(Rgb(0, 0, 255)))
+        Assert.Equal(New Integer() {0, 128, 128}, YCrCb(Rgb(0, 0, 0)))
     End Sub
 
     <Fact>
