@@ -198,7 +198,7 @@ Partial Public Class MainForm
 
         PaletteGraphics = PalletePicture.CreateGraphics
         PalletePicture.BackColor = Color.White
-        PaletteGraphics.Clear(BackColor)
+        PaletteGraphics.Clear(PalletePicture.BackColor)
 
         ' The minimum starts above any channel value and the maximum below, so the first pixel
         ' replaces both.
@@ -241,10 +241,13 @@ Partial Public Class MainForm
                 If MinB > ColorB Then MinB = ColorB
                 If MaxB < ColorB Then MaxB = ColorB
 
-                PaletteGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(ColorR, ColorG, ColorB))), X, Y, 2, 2)
+                Using CellBrush As New SolidBrush(ColorTranslator.FromOle(RGB(ColorR, ColorG, ColorB)))
+                    PaletteGraphics.FillRectangle(CellBrush, X, Y, 2, 2)
+                End Using
 
             Next X
         Next Y
+        PaletteGraphics.Dispose()
         DrawBrightBar()
     End Sub
 
@@ -295,9 +298,12 @@ Partial Public Class MainForm
         For XLen = X To RedPicture.Width - 2 Step increment
             xa = XLen
             ya = 0
-            PicGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(Y, 0, 0))), xa, ya, 2, YLen)
+            Using BarBrush As New SolidBrush(ColorTranslator.FromOle(RGB(Y, 0, 0)))
+                PicGraphics.FillRectangle(BarBrush, xa, ya, 2, YLen)
+            End Using
             Y = Y + 1
         Next XLen
+        PicGraphics.Dispose()
     End Sub
 
     Private Sub WriteGreenPicture()
@@ -312,9 +318,12 @@ Partial Public Class MainForm
         For XLen = X To GreenPicture.Width - 2 Step increment
             xa = XLen
             ya = 0
-            PicGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(0, Y, 0))), xa, ya, 2, YLen)
+            Using BarBrush As New SolidBrush(ColorTranslator.FromOle(RGB(0, Y, 0)))
+                PicGraphics.FillRectangle(BarBrush, xa, ya, 2, YLen)
+            End Using
             Y = Y + 1
         Next XLen
+        PicGraphics.Dispose()
     End Sub
 
     Private Sub WriteBluePicture()
@@ -329,9 +338,12 @@ Partial Public Class MainForm
         For XLen = X To BluePicture.Width - 2 Step increment
             xa = XLen
             ya = 0
-            PicGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(0, 0, Y))), xa, ya, 2, YLen)
+            Using BarBrush As New SolidBrush(ColorTranslator.FromOle(RGB(0, 0, Y)))
+                PicGraphics.FillRectangle(BarBrush, xa, ya, 2, YLen)
+            End Using
             Y = Y + 1
         Next XLen
+        PicGraphics.Dispose()
     End Sub
 
 
@@ -354,11 +366,14 @@ Partial Public Class MainForm
 
         For index As Integer = 0 To 255
             X = BrightPicture.Width / 255 * index
-            BrightGraphics.FillRectangle(New SolidBrush(ColorTranslator.FromOle(RGB(GrayLevel, GrayLevel, GrayLevel))), X, Y, Width, Height)
+            Using BarBrush As New SolidBrush(ColorTranslator.FromOle(RGB(GrayLevel, GrayLevel, GrayLevel)))
+                BrightGraphics.FillRectangle(BarBrush, X, Y, Width, Height)
+            End Using
             GrayLevel += 1
             ' This clamp holds the value at 255 after the last of the 256 bars.
             If GrayLevel > 255 Then GrayLevel = 255
         Next
+        BrightGraphics.Dispose()
 
     End Sub
 
@@ -480,6 +495,7 @@ Partial Public Class MainForm
                 End If
             End If
         End If
+        PanelGraphics.Dispose()
     End Sub
     Private Sub PalletePicture_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PalletePicture.MouseMove
         Dim LLine, RLine As Integer
