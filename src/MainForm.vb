@@ -185,7 +185,7 @@ Partial Public Class MainForm
 
     End Sub
 
-    Private Sub FormMain_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
+    Private Sub MainForm_Paint(ByVal sender As System.Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles Me.Paint
 
     End Sub
 
@@ -378,7 +378,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub RedBar_Scroll_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedBar.Scroll
+    Private Sub RedBar_Scroll(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RedBar.Scroll
         RedChanged = True
         biasR = RedBar.Value
         RedText.Text = Format(biasR, "")
