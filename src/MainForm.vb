@@ -18,74 +18,72 @@ Partial Public Class MainForm
         Me.Text = My.Application.Info.ProductName & " V" & n1 & "." & n2 & "." & n3
 
         Dim Margin As Double
-        Dim First As Double
-        Dim NoOfColor As Integer
+        Dim RowPitch As Double
+        Dim Row As Integer
 
-        ' NoOfColor briefly holds the usable height, then is reset and used as the row index. The
-        ' row pitch is that height / 12 + 0.2. A 370-high panel gives 30.2, so row 11 sits at
-        ' 332.2, which rounds to 332.
-        NoOfColor = Panel2.Height - 10
-        First = NoOfColor / 12 + 0.2
+        ' The row pitch is the usable height / 12 + 0.2. A 370-high panel gives 30.2, so row 11
+        ' sits at 332.2, which rounds to 332.
+        RowPitch = (Panel2.Height - 10) / 12 + 0.2
         Margin = 4.0
-        NoOfColor = 0
+        Row = 0
 
-        PictureBox1.Top = First * NoOfColor
+        PictureBox1.Top = RowPitch * Row
         TextBox1.Top = PictureBox1.Top
         PanelRGB1.Top = TextBox1.Top + TextBox1.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
-        PictureBox2.Top = First * NoOfColor
+        PictureBox2.Top = RowPitch * Row
         TextBox2.Top = PictureBox2.Top
         PanelRGB2.Top = TextBox2.Top + TextBox2.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
-        PictureBox3.Top = First * NoOfColor
+        PictureBox3.Top = RowPitch * Row
         TextBox3.Top = PictureBox3.Top
         PanelRGB3.Top = TextBox3.Top + TextBox3.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
-        PictureBox4.Top = First * NoOfColor
+        PictureBox4.Top = RowPitch * Row
         TextBox4.Top = PictureBox4.Top
         PanelRGB4.Top = TextBox4.Top + TextBox4.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
-        PictureBox5.Top = First * NoOfColor
+        PictureBox5.Top = RowPitch * Row
         TextBox5.Top = PictureBox5.Top
         PanelRGB5.Top = TextBox5.Top + TextBox5.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
-        PictureBox6.Top = First * NoOfColor
+        PictureBox6.Top = RowPitch * Row
         TextBox6.Top = PictureBox6.Top
         PanelRGB6.Top = TextBox6.Top + TextBox6.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
-        PictureBox7.Top = First * NoOfColor
+        PictureBox7.Top = RowPitch * Row
         TextBox7.Top = PictureBox7.Top
         PanelRGB7.Top = TextBox7.Top + TextBox7.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
-        PictureBox8.Top = First * NoOfColor
+        PictureBox8.Top = RowPitch * Row
         TextBox8.Top = PictureBox8.Top
         PanelRGB8.Top = TextBox8.Top + TextBox8.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
-        PictureBox9.Top = First * NoOfColor
+        PictureBox9.Top = RowPitch * Row
         TextBox9.Top = PictureBox9.Top
         PanelRGB9.Top = TextBox9.Top + TextBox9.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
 
-        PictureBox10.Top = First * NoOfColor
+        PictureBox10.Top = RowPitch * Row
         TextBox10.Top = PictureBox10.Top
         PanelRGB10.Top = TextBox10.Top + TextBox10.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
-        PictureBox11.Top = First * NoOfColor
+        PictureBox11.Top = RowPitch * Row
         TextBox11.Top = PictureBox11.Top
         PanelRGB11.Top = TextBox11.Top + TextBox11.Height + Margin
-        NoOfColor += 1
+        Row += 1
 
-        PictureBox12.Top = First * NoOfColor
+        PictureBox12.Top = RowPitch * Row
         TextBox12.Top = PictureBox12.Top
         PanelRGB12.Top = TextBox12.Top + TextBox12.Height + Margin
 
