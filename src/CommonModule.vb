@@ -296,7 +296,6 @@ Module CommonModule
         Dim G As Double
         Dim B As Double
         Dim I As Double
-        Dim J As Double
         Dim F As Double
         Dim P As Double
         Dim Q As Double
@@ -315,10 +314,9 @@ Module CommonModule
             Q = V * (1 - F * S)
             T = V * (1 - (1 - F) * S)
 
-            J = I
             ' H must lie in 0 to 359 here. H = 360 gives I = 6, which matches no case and leaves
             ' R, G and B at 0 (black).
-            Select Case J
+            Select Case I
                 Case 0
                     R = V
                     G = T

@@ -284,63 +284,54 @@ Partial Public Class MainForm
 
     Private Sub WriteRedPicture()
         Dim PicGraphics As Graphics
-        Dim X, Y, xa, ya, YLen, XLen, increment As Integer
+        Dim X, Level, YLen, increment As Integer
 
         PicGraphics = RedPicture.CreateGraphics
-        Y = 0
+        Level = 0
         YLen = RedPicture.Height
-        X = 0
         ' The Integer result rounds. A 510-wide picture gives a step of 2 and 255 bars shaded 0 to
         ' 254.
         increment = RedPicture.Width / 255
-        For XLen = X To RedPicture.Width - 2 Step increment
-            xa = XLen
-            ya = 0
-            Using BarBrush As New SolidBrush(ColorTranslator.FromOle(RGB(Y, 0, 0)))
-                PicGraphics.FillRectangle(BarBrush, xa, ya, 2, YLen)
+        For X = 0 To RedPicture.Width - 2 Step increment
+            Using BarBrush As New SolidBrush(ColorTranslator.FromOle(RGB(Level, 0, 0)))
+                PicGraphics.FillRectangle(BarBrush, X, 0, 2, YLen)
             End Using
-            Y = Y + 1
-        Next XLen
+            Level = Level + 1
+        Next X
         PicGraphics.Dispose()
     End Sub
 
     Private Sub WriteGreenPicture()
         Dim PicGraphics As Graphics
-        Dim X, Y, xa, ya, YLen, XLen, increment As Integer
+        Dim X, Level, YLen, increment As Integer
 
         PicGraphics = GreenPicture.CreateGraphics
-        Y = 0
+        Level = 0
         YLen = GreenPicture.Height
-        X = 0
         increment = GreenPicture.Width / 255
-        For XLen = X To GreenPicture.Width - 2 Step increment
-            xa = XLen
-            ya = 0
-            Using BarBrush As New SolidBrush(ColorTranslator.FromOle(RGB(0, Y, 0)))
-                PicGraphics.FillRectangle(BarBrush, xa, ya, 2, YLen)
+        For X = 0 To GreenPicture.Width - 2 Step increment
+            Using BarBrush As New SolidBrush(ColorTranslator.FromOle(RGB(0, Level, 0)))
+                PicGraphics.FillRectangle(BarBrush, X, 0, 2, YLen)
             End Using
-            Y = Y + 1
-        Next XLen
+            Level = Level + 1
+        Next X
         PicGraphics.Dispose()
     End Sub
 
     Private Sub WriteBluePicture()
         Dim PicGraphics As Graphics
-        Dim X, Y, xa, ya, YLen, XLen, increment As Integer
+        Dim X, Level, YLen, increment As Integer
 
         PicGraphics = BluePicture.CreateGraphics
-        Y = 0
+        Level = 0
         YLen = BluePicture.Height
-        X = 0
         increment = BluePicture.Width / 255
-        For XLen = X To BluePicture.Width - 2 Step increment
-            xa = XLen
-            ya = 0
-            Using BarBrush As New SolidBrush(ColorTranslator.FromOle(RGB(0, 0, Y)))
-                PicGraphics.FillRectangle(BarBrush, xa, ya, 2, YLen)
+        For X = 0 To BluePicture.Width - 2 Step increment
+            Using BarBrush As New SolidBrush(ColorTranslator.FromOle(RGB(0, 0, Level)))
+                PicGraphics.FillRectangle(BarBrush, X, 0, 2, YLen)
             End Using
-            Y = Y + 1
-        Next XLen
+            Level = Level + 1
+        Next X
         PicGraphics.Dispose()
     End Sub
 
