@@ -426,30 +426,23 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub PalletePicture_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PalletePicture.MouseClick
-        Dim PanelGraphics As Graphics
-        Dim LLine, RLine As Integer
+        Dim RLine As Integer
         Dim LLengthR, LLengthG, LLengthB As Double
-        Dim TmpY, TmpX As Integer
 
 
-        PanelGraphics = PalletePicture.CreateGraphics
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
 
-            TmpY = e.Y
-            TmpX = e.X
-
-            RLine = PointG.Y - TmpY
-            LLine = TmpX - PointG.X
+            RLine = PointG.Y - e.Y
 
             Edge = GetMinMax(RLine)
 
             ' RLine is the height above the base. Points below the base or above the apex are
             ' ignored before the row span is checked.
             If RLine >= 0 And RLine <= PointG.Y - PointR.Y Then
-                If TmpX >= Edge.Min And TmpX <= Edge.Max Then
-                    LLengthR = GetLength(TmpX, TmpY, PointR)
-                    LLengthG = GetLength(TmpX, TmpY, PointG)
-                    LLengthB = GetLength(TmpX, TmpY, PointB)
+                If e.X >= Edge.Min And e.X <= Edge.Max Then
+                    LLengthR = GetLength(e.X, e.Y, PointR)
+                    LLengthG = GetLength(e.X, e.Y, PointG)
+                    LLengthB = GetLength(e.X, e.Y, PointB)
 
                     ' This must stay the same formula as the palette drawing, or the picked colour
                     ' will not match the pixel under the cursor.
@@ -484,29 +477,23 @@ Partial Public Class MainForm
                 End If
             End If
         End If
-        PanelGraphics.Dispose()
     End Sub
     Private Sub PalletePicture_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles PalletePicture.MouseMove
-        Dim LLine, RLine As Integer
+        Dim RLine As Integer
         Dim LLengthR, LLengthG, LLengthB As Double
-        Dim TmpY, TmpX As Integer
         Dim Mouse As ColorData
 
         If e.Button = System.Windows.Forms.MouseButtons.Left Then
 
-            TmpY = e.Y
-            TmpX = e.X
-
-            RLine = PointG.Y - TmpY
-            LLine = TmpX - PointG.X
+            RLine = PointG.Y - e.Y
 
             Edge = GetMinMax(RLine)
 
             If RLine >= 0 And RLine <= PointG.Y - PointR.Y Then
-                If TmpX >= Edge.Min And TmpX <= Edge.Max Then
-                    LLengthR = GetLength(TmpX, TmpY, PointR)
-                    LLengthG = GetLength(TmpX, TmpY, PointG)
-                    LLengthB = GetLength(TmpX, TmpY, PointB)
+                If e.X >= Edge.Min And e.X <= Edge.Max Then
+                    LLengthR = GetLength(e.X, e.Y, PointR)
+                    LLengthG = GetLength(e.X, e.Y, PointG)
+                    LLengthB = GetLength(e.X, e.Y, PointB)
                     ' Dragging works on a local copy and leaves Picked unchanged. Only a click
                     ' commits the colour and moves the adjust bars.
                     Mouse.R = 255 - (LLengthR / Triangle * 255) + biasR + biasBright
